@@ -49,8 +49,8 @@ Partial Public Class RT_Registry_Tweaker
                         End If
                         If ctl.Text.Trim() = "Menu Show Delay" Then
                             registrykey1 = Registry.CurrentUser.CreateSubKey("Control Panel\Desktop")
-                            ' Because the kind is String, the integer 4 is stored as the text "4".
-                            registrykey1.SetValue("MenuShowDelay", 4, RegistryValueKind.String)
+                            ' Stored as the text "4", a String value.
+                            registrykey1.SetValue("MenuShowDelay", "4", RegistryValueKind.String)
                             registrykey1.Close()
                         End If
                         If ctl.Text.Trim() = "Auto EndTask" Then

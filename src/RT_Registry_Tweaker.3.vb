@@ -176,7 +176,33 @@ Partial Public Class RT_Registry_Tweaker
 
 #End Region
 
-    Private Sub btn_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Apply.Click
+        Add_Reg_Desktop()
+        Taskbar_Desktop()
+        Add_reg_Mediacenter()
+    End Sub
+
+    ''' <summary>
+    ''' Clears the window back to the state it opens in. The registry is left as it is.
+    ''' </summary>
+    Private Sub btn_Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Reset.Click
+        For Each grp As GroupBox In New GroupBox() {GroupBox3, GroupBox5, GroupBox12}
+            For Each ctl As Control In grp.Controls
+                If TypeOf ctl Is CheckBox Then
+                    CType(ctl, CheckBox).Checked = False
+                End If
+            Next
+        Next
+        cbo_taskbarbutton.SelectedIndex = -1
+        cbo_Startmenuaction.SelectedIndex = -1
+        cbo_display.SelectedIndex = -1
+    End Sub
+
+    Private Sub btn_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_About.Click
         About.ShowDialog()
+    End Sub
+
+    Private Sub btn_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Exit.Click
+        Me.Close()
     End Sub
 End Class
