@@ -75,7 +75,7 @@ Partial Public Class RT_Registry_Tweaker
                             registrykey1.Close()
                         End If
                         If ctl.Text.Trim() = "Show Hidden Wallpapers and Themes" Then
-                            registrykey1 = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Wallpapers\KnownFolders\0\Windows Wallpapers\MergeFoldersp")
+                            registrykey1 = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Wallpapers\KnownFolders\0\Windows Wallpapers\MergeFolders")
                             ' Each value name is a path with %windir% left unexpanded in the name
                             ' itself, and the data is an empty string.
                             registrykey1.SetValue("%windir%\Globalization\MCT\MCT-AU\Wallpaper", "", RegistryValueKind.String)

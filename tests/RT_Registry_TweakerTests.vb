@@ -7,6 +7,7 @@ Public Class RT_Registry_TweakerTests
     Private Const DesktopKey As String = "Control Panel\Desktop"
     Private Const AdvancedKey As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"
     Private Const MediaCenterKey As String = "Software\Microsoft\Windows\CurrentVersion\Media Center\Settings\"
+    Private Const MergeFoldersKey As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\Wallpapers\KnownFolders\0\Windows Wallpapers\MergeFolders"
 
     Private Shared Function Find(ByVal form As Form, ByVal name As String) As Control
         Return form.Controls.Find(name, True)(0)
@@ -75,9 +76,11 @@ Public Class RT_Registry_TweakerTests
     <Fact>
     Public Sub Apply_WritesTickedDesktopTweaksOnly()
         Forget(DesktopKey, "MenuShowDelay", "FontSmoothing", "FontSmoothingType", "FontSmoothingGamma", "FontSmoothingOrientation", "AutoEndTasks")
+        Forget(MergeFoldersKey, "%windir%\Globalization\MCT\MCT-US\Wallpaper")
         Dim form = Shown()
         Tick(form, "Menu Show Delay")
         Tick(form, "Font Smoothing")
+        Tick(form, "Show Hidden Wallpapers and Themes")
         Click(form, "btn_Apply")
         form.Close()
         AssertValue(DesktopKey, "MenuShowDelay", "4", RegistryValueKind.String)
@@ -85,6 +88,7 @@ Public Class RT_Registry_TweakerTests
         AssertValue(DesktopKey, "FontSmoothingType", 2, RegistryValueKind.DWord)
         AssertValue(DesktopKey, "FontSmoothingGamma", 1000, RegistryValueKind.DWord)
         AssertValue(DesktopKey, "FontSmoothingOrientation", 1, RegistryValueKind.DWord)
+        AssertValue(MergeFoldersKey, "%windir%\Globalization\MCT\MCT-US\Wallpaper", "", RegistryValueKind.String)
         Assert.Null(Registry.CurrentUser.OpenSubKey(DesktopKey).GetValue("AutoEndTasks"))
     End Sub
 
