@@ -13,14 +13,14 @@ Partial Public Class RT_Registry_Tweaker
         For Each ctl As Control In Me.GroupBox3.Controls
             If TypeOf (ctl) Is CheckBox Then
                 If CType(ctl, CheckBox).Checked Then
-                    ' The empty Catch swallows any failure for this checkbox, and the loop moves
-                    ' on to the next one. Values set before the failing call stay written.
+                    ' The Catch shows any failure for this checkbox, and the loop moves on to
+                    ' the next one. Values set before the failing call stay written.
                     Try
                         ' Options are matched on the trimmed caption, so renaming a checkbox
                         ' silently drops its tweak.
                         If ctl.Text.Trim() = "Personalization" Then
                             ' Writing under LocalMachine needs administrator rights. Without them,
-                            ' CreateSubKey throws and the option is skipped through the Catch.
+                            ' CreateSubKey throws and the Catch reports the option as not applied.
                             registrykey1 = Registry.LocalMachine.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Personalization")
                             registrykey1.SetValue("AllowPersonalization", 1, RegistryValueKind.DWord)
                             registrykey1.Close()
@@ -109,6 +109,7 @@ Partial Public Class RT_Registry_Tweaker
                             registrykey1.Close()
                         End If
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message, ctl.Text.Trim(), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Finally
                         ' Closes whatever key the field last held. That is usually a key the
                         ' matching branch already closed, or a key from an earlier pass when this
@@ -174,6 +175,7 @@ Partial Public Class RT_Registry_Tweaker
                             registrykey1.Close()
                         End If
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message, ctl.Text.Trim(), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Finally
                         If registrykey1 IsNot Nothing Then
                             registrykey1.Close()

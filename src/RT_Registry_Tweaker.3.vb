@@ -17,8 +17,8 @@ Partial Public Class RT_Registry_Tweaker
             If TypeOf ctrl Is CheckBox Then
                 Dim cbox As CheckBox = DirectCast(ctrl, CheckBox)
                 If cbox.Checked Then
-                    ' Each ticked box gets its own Try, so a failed write is swallowed and the
-                    ' loop moves on to the next box.
+                    ' Each ticked box gets its own Try, so a failed write is shown and the loop
+                    ' moves on to the next box.
                     Try
 
                         ' Options are matched on the exact trimmed caption, so changing a
@@ -145,7 +145,7 @@ Partial Public Class RT_Registry_Tweaker
                         End If
 
                     Catch ex As System.Exception
-
+                        MessageBox.Show(ex.Message, cbox.Text.Trim(), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Finally
                         If registrykey1 IsNot Nothing Then
                             registrykey1.Close()
