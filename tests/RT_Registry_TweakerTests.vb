@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports Microsoft.Win32
-Imports Tweaks
 
 Public Class RT_Registry_TweakerTests
 
